@@ -16,7 +16,7 @@ Public Class Form1
             image.Image = My.Resources.thr
         End If
         If ComboBox1.SelectedItem = "THR Gegar" Then
-            MediaPlayer.URL = " mms://rs5.radiostreamer.com/AMP_THRG"
+            MediaPlayer.URL = "mms://rs5.radiostreamer.com/AMP_THRG"
             ' Both THR stations share one logo.
             image.Image = My.Resources.thr
         End If

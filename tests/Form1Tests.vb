@@ -33,6 +33,8 @@ Public Class Form1Tests
             Assert.Equal("mms://rs5.radiostreamer.com/amp_hitz/", form.MediaPlayer.URL)
             Assert.True(form.MediaPlayer.Playing)
             Assert.Equal(Colour(selnemex.My.Resources.hitz), Colour(form.image.Image))
+            Play(form, "THR Gegar")
+            Assert.Equal("mms://rs5.radiostreamer.com/AMP_THRG", form.MediaPlayer.URL)
         End Using
     End Sub
 
